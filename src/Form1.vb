@@ -155,6 +155,7 @@ Friend Class Form1
         End If
 
         'SG4105からの返事を返す
+        RxBuf = New String(Chr(0), 256)
         Result = PCIGPIBAX.gpred(GpAdrsBuf, RxBuf, Len(RxBuf))
         If Result Then
             'エラーの発生時
@@ -174,6 +175,7 @@ Friend Class Form1
         End If
 
         'SG4105からの返事を返す
+        RxBuf = New String(Chr(0), 256)
         Result = PCIGPIBAX.gpred(GpAdrsBuf, RxBuf, Len(RxBuf))
         If Result Then
             'エラーの発生時
