@@ -11,7 +11,5 @@ Module Module1
     Public Const DISABLE_SRQ_INTERRUPT As Short = &H0
 
     '********** System Resource Variable 
-    Public MyGpibAdrs As Short
-    Public GpAdrsBuf As String
     Public Status As Short
 End Module
